@@ -58,13 +58,14 @@ Public Class GameTests
     Public Sub APieceLandsOnRowNineAndTheNextSpawnsAtTheTop()
         Dim game = StartGame()
         Dim landed = FilledCells(game)
+        Dim board = landed
         For tick = 1 To 9
             game.TimerEventProcessor(Nothing, EventArgs.Empty)
-            If FilledCells(game).Count > 4 Then Exit For
-            landed = FilledCells(game)
+            board = FilledCells(game)
+            If board.Count > 4 Then Exit For
+            landed = board
         Next
         Assert.Equal(9, landed.Max(Function(c) c.Y))
-        Dim board = FilledCells(game)
         Assert.Equal(8, board.Count)
         Assert.All(landed, Sub(c) Assert.Contains(c, board))
         Assert.All(board.Except(landed), Sub(c) Assert.InRange(c.Y, 1, 2))
@@ -73,10 +74,8 @@ Public Class GameTests
     <Fact>
     Public Sub WhenThePieceCannotDropAndTheTopIsBlockedTheTimerStops()
         Dim game = StartGame()
-        ' The live piece holds row 1; filling the free cells of rows 2 and 3 leaves it no room.
-        For Each name In {"2", "3"}.SelectMany(Function(row) Enumerable.Range(1, 8).Select(Function(column) "PB" & column & row))
-            If game.Controls(name).BackColor = game.BackColor Then game.Controls(name).BackColor = Color.Black
-        Next
+        ' The live piece holds row 1; filling rows 2 and 3 leaves it no room.
+        Paint(game, 2, 3, Color.Black)
         Assert.Null(game.generateNextPiece())
         Dim board = FilledCells(game)
         game.TimerEventProcessor(Nothing, EventArgs.Empty)
