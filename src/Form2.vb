@@ -87,9 +87,9 @@ Public Class Form2
 
         '1 and 2)
         Call Randomize()
-        ' Rnd is below 1, so this gives 0 to 6; e.g. Rnd 0.5 gives Ceiling(3.5) - 1 = 3.
-        intRndBrick = Math.Ceiling(Rnd() * 7) - 1
-        intRndColor = Math.Ceiling(Rnd() * 7) - 1
+        ' Rnd is 0 up to below 1, so this gives 0 to 6; e.g. Rnd 0.5 gives Int(3.5) = 3.
+        intRndBrick = Int(Rnd() * 7)
+        intRndColor = Int(Rnd() * 7)
 
         ' In a cell name the first digit is the column (1 to 8) and the second the row (1 to 9,
         ' top first); this scans the top row.
