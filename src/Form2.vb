@@ -10,15 +10,15 @@ Public Class Form2
         Dim intRow As Integer
         Dim intCol As Integer
         intInterval = 1
-        For intRow = 1 To 8
-            For intCol = 1 To 9
+        For intCol = 1 To 8
+            For intRow = 1 To 9
                 ' inline code does not work yet, so we'll set the .tag to blank at form-load. 
-                returnslotname(intRow, intCol).Tag = " "
+                returnslotname(intCol, intRow).Tag = " "
                 ' next, we set the back color to invisible:
-                strSlot = "PB" & intRow.ToString & intCol.ToString
+                strSlot = "PB" & intCol.ToString & intRow.ToString
                 Me.Controls.Item(strSlot).BackColor = Me.BackColor
-            Next intCol
-        Next intRow
+            Next intRow
+        Next intCol
 
         objCurrentPiece = generateNextPiece()
         If objCurrentPiece Is Nothing Then
