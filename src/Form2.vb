@@ -13,7 +13,7 @@ Public Class Form2
         For intCol = 1 To 8
             For intRow = 1 To 9
                 ' inline code does not work yet, so we'll set the .tag to blank at form-load. 
-                returnslotname(intCol, intRow).Tag = " "
+                returnSlot(intCol, intRow).Tag = " "
                 ' next, we set the back color to invisible:
                 strSlot = "PB" & intCol.ToString & intRow.ToString
                 Me.Controls.Item(strSlot).BackColor = Me.BackColor
@@ -51,11 +51,11 @@ Public Class Form2
         End If
     End Sub
 
-    Public Function returnslotname(ByVal x, ByVal y) As PictureBox
-        For Each [single] As Object In Me.Controls
+    Public Function returnSlot(ByVal x, ByVal y) As PictureBox
+        For Each objControl As Object In Me.Controls
             ' Names are built from single digits, so indices must stay within 1 to 9.
-            If [single].name = "PB" & x & y Then
-                Return [single]
+            If objControl.Name = "PB" & x & y Then
+                Return objControl
             End If
         Next
         ' With no match, PB11 is returned rather than Nothing.
