@@ -19,15 +19,15 @@ Module ClassModule
         ''' <summary>
         ''' Two cells are equal when both column and row match.
         ''' </summary>
-        Public Shared Operator =(ByVal Cone As cell, ByVal Ctwo As cell) As Boolean
-            If Cone.column = Ctwo.column And Cone.row = Ctwo.row Then
+        Public Shared Operator =(ByVal cellOne As cell, ByVal cellTwo As cell) As Boolean
+            If cellOne.column = cellTwo.column And cellOne.row = cellTwo.row Then
                 Return True
             Else
                 Return False
             End If
         End Operator
-        Public Shared Operator <>(ByVal Cone As cell, ByVal Ctwo As cell) As Boolean
-            Return Not (Cone = Ctwo)
+        Public Shared Operator <>(ByVal cellOne As cell, ByVal cellTwo As cell) As Boolean
+            Return Not (cellOne = cellTwo)
         End Operator
     End Class
     Public Class piece
