@@ -37,14 +37,14 @@ Public Class Form2
 
         Dim blnCanMove As Boolean
         ' Late-bound call; False ends this piece and spawns the next.
-        blnCanMove = objCurrentPiece.progressdown()
+        blnCanMove = objCurrentPiece.progressDown()
         'if none of the current objects are on level 1, then proceed:
         If blnCanMove = True Then
             Me.Refresh()
         Else
             'reset the block
             objCurrentPiece = generateNextPiece()
-            ' Stopping here keeps later ticks from calling progressdown on Nothing.
+            ' Stopping here keeps later ticks from calling progressDown on Nothing.
             If objCurrentPiece Is Nothing Then
                 myTimer.Stop()
             End If
